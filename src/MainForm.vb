@@ -82,4 +82,8 @@ Public Class MainForm
             SysInfo.SaveAllSYSTEMInformation(sfd.FileName)
         End If
     End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
 End Class

@@ -107,6 +107,13 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub ExitClosesTheWindow()
+        Dim form As MainForm = ShownForm()
+        CType(form.MainMenuStrip.Items("ApplicationToolStripMenuItem"), ToolStripMenuItem).DropDownItems("ExitToolStripMenuItem").PerformClick()
+        Assert.True(form.IsDisposed)
+    End Sub
+
+    <Fact>
     Public Sub SaveAllApplicationInformationWritesTheProgramsTab()
         Dim file As String = IO.Path.GetTempFileName()
         Call New CSysInformation().SaveAllApplicationInformation(file)
