@@ -210,13 +210,11 @@ Public Class CSysInformation
 #Region "Installed programs"
     Public Function ProgramList() As List(Of String)
         Dim programs As New List(Of String)
-        Dim uninstall As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall")
-        If uninstall IsNot Nothing Then
-            For Each name As String In uninstall.GetSubKeyNames()
-                Dim displayName As Object = uninstall.OpenSubKey(name).GetValue("DisplayName")
-                If displayName IsNot Nothing Then programs.Add(displayName.ToString())
-            Next
-        End If
+        Const Uninstall As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\"
+        For Each name As String In SubKeyNames(Uninstall)
+            Dim displayName As Object = Registry.LocalMachine.OpenSubKey(Uninstall & name).GetValue("DisplayName")
+            If displayName IsNot Nothing Then programs.Add(displayName.ToString())
+        Next
         Return programs
     End Function
 

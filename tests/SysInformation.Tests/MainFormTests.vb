@@ -33,6 +33,15 @@ Public Class MainFormTests
         Return CType(Box(form, name), ListBox).Items.Cast(Of String)().ToArray()
     End Function
 
+    ' What a Save item writes into a new temporary file.
+    Private Shared Function Saved(ByVal save As Action(Of String)) As String
+        Dim file As String = IO.Path.GetTempFileName()
+        save(file)
+        Dim text As String = IO.File.ReadAllText(file)
+        IO.File.Delete(file)
+        Return text
+    End Function
+
     ' The first processor's field of /proc/cpuinfo.
     Private Shared Function CpuInfo(ByVal field As String) As String
         Dim line As String = IO.File.ReadAllLines("/proc/cpuinfo").First(Function(l) l.StartsWith(field))
@@ -115,10 +124,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub SaveAllApplicationInformationWritesTheProgramsTab()
-        Dim file As String = IO.Path.GetTempFileName()
-        Call New CSysInformation().SaveAllApplicationInformation(file)
-        Dim text As String = IO.File.ReadAllText(file)
-        IO.File.Delete(file)
+        Dim text As String = Saved(AddressOf New CSysInformation().SaveAllApplicationInformation)
         For Each shown As String In {"Zeta Editor", "Alpha Tools", "v2.0.50727", "v4", IEVersion, "Applications Installed", "Internet Explorer version"}
             Assert.Contains(shown, text)
         Next
@@ -127,10 +133,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub SaveAllSystemInformationWritesEachTab()
-        Dim file As String = IO.Path.GetTempFileName()
-        Call New CSysInformation().SaveAllSYSTEMInformation(file)
-        Dim text As String = IO.File.ReadAllText(file)
-        IO.File.Delete(file)
+        Dim text As String = Saved(AddressOf New CSysInformation().SaveAllSYSTEMInformation)
         Assert.Contains("Computer Name: " & SystemInformation.ComputerName, text)
         Assert.Contains("Processor (CPU): " & CpuInfo("model name"), text)
         Assert.Contains("Drive: /", text)
