@@ -117,25 +117,25 @@ Public Class CSysInformation
 #Region "Memory info"
     Public ReadOnly Property SystemRam() As String
         Get
-            Return My.Computer.Info.TotalPhysicalMemory \ 1048576 & " MB"
+            Return Megabytes(My.Computer.Info.TotalPhysicalMemory)
         End Get
     End Property
 
     Public ReadOnly Property AvailablePsihicalMemory() As String
         Get
-            Return My.Computer.Info.AvailablePhysicalMemory \ 1048576 & " MB"
+            Return Megabytes(My.Computer.Info.AvailablePhysicalMemory)
         End Get
     End Property
 
     Public ReadOnly Property TotalVirtualMemory() As String
         Get
-            Return My.Computer.Info.TotalVirtualMemory \ 1048576 & " MB"
+            Return Megabytes(My.Computer.Info.TotalVirtualMemory)
         End Get
     End Property
 
     Public ReadOnly Property AvailableVirtualMemory() As String
         Get
-            Return My.Computer.Info.AvailableVirtualMemory \ 1048576 & " MB"
+            Return Megabytes(My.Computer.Info.AvailableVirtualMemory)
         End Get
     End Property
 
@@ -145,6 +145,10 @@ Public Class CSysInformation
             Return (total - My.Computer.Info.AvailablePhysicalMemory) * 100 \ total & " %"
         End Get
     End Property
+
+    Private Function Megabytes(ByVal Bytes As ULong) As String
+        Return Bytes \ 1048576 & " MB"
+    End Function
 #End Region
 
 #Region "Network info"
