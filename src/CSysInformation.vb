@@ -121,7 +121,7 @@ Public Class CSysInformation
         End Get
     End Property
 
-    Public ReadOnly Property AvailablePsihicalMemory() As String
+    Public ReadOnly Property AvailablePhysicalMemory() As String
         Get
             Return Megabytes(My.Computer.Info.AvailablePhysicalMemory)
         End Get
@@ -292,7 +292,7 @@ Public Class CSysInformation
             sw.WriteLine(AllDriveInformation)
             sw.WriteLine("Memory info")
             sw.WriteLine("System Ram: " & SystemRam)
-            sw.WriteLine("Available Physical Memory: " & AvailablePsihicalMemory)
+            sw.WriteLine("Available Physical Memory: " & AvailablePhysicalMemory)
             sw.WriteLine("Total Virtual Memory: " & TotalVirtualMemory)
             sw.WriteLine("Available Virtual Memory: " & AvailableVirtualMemory)
             sw.WriteLine("Memory Load: " & MemoryLoad)

@@ -25,7 +25,7 @@ Public Class MainForm
         txtTotVirtMem.Text = SysInfo.TotalVirtualMemory
         txtMemLoad.Text = SysInfo.MemoryLoad
         txtAvVirtMem.Text = SysInfo.AvailableVirtualMemory
-        txtAvPhys.Text = SysInfo.AvailablePsihicalMemory
+        txtAvPhys.Text = SysInfo.AvailablePhysicalMemory
         txtDomainName.Text = SysInfo.DomainName
         txtIsConnected.Text = SysInfo.IsConnected
         txtHostName.Text = SysInfo.HostName
