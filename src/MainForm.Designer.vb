@@ -87,7 +87,7 @@ Partial Class MainForm
         Me.Label14 = New System.Windows.Forms.Label
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.ApplicationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.SaveapplicatToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SaveallapplicationinformationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SaveallsysteminformationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TabControl1.SuspendLayout()
@@ -859,14 +859,14 @@ Partial Class MainForm
         '
         'ApplicationToolStripMenuItem
         '
-        Me.ApplicationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SaveapplicatToolStripMenuItem, Me.SaveallsysteminformationToolStripMenuItem, Me.ExitToolStripMenuItem})
+        Me.ApplicationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SaveallapplicationinformationToolStripMenuItem, Me.SaveallsysteminformationToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.ApplicationToolStripMenuItem.Name = "ApplicationToolStripMenuItem"
         Me.ApplicationToolStripMenuItem.Text = "Application"
         '
-        'SaveapplicatToolStripMenuItem
+        'SaveallapplicationinformationToolStripMenuItem
         '
-        Me.SaveapplicatToolStripMenuItem.Name = "SaveapplicatToolStripMenuItem"
-        Me.SaveapplicatToolStripMenuItem.Text = "Save all &application information"
+        Me.SaveallapplicationinformationToolStripMenuItem.Name = "SaveallapplicationinformationToolStripMenuItem"
+        Me.SaveallapplicationinformationToolStripMenuItem.Text = "Save all &application information"
         '
         'SaveallsysteminformationToolStripMenuItem
         '
@@ -972,7 +972,7 @@ Partial Class MainForm
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents ApplicationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SaveapplicatToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveallapplicationinformationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveallsysteminformationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 

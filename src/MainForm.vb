@@ -68,7 +68,7 @@ Public Class MainForm
         txtUsingDHCP.Text = SysInfo.DHCP(lstAdapters.SelectedItem.ToString)
     End Sub
 
-    Private Sub SaveapplicatToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveapplicatToolStripMenuItem.Click
+    Private Sub SaveallapplicationinformationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveallapplicationinformationToolStripMenuItem.Click
         Dim sfd As New SaveFileDialog
         ' Cancelling the dialog writes nothing.
         If sfd.ShowDialog = Windows.Forms.DialogResult.OK Then
